@@ -4,7 +4,7 @@
 Module Dialogs
     ''' <summary>
     ''' Runs act while a timer on this thread answers, in turn, each form that opens meanwhile.
-    ''' Returns the captions of the forms answered.
+    ''' Returns the captions of the forms answered. An answer that fails closes its form, so the test fails rather than waits.
     ''' </summary>
     Function Answering(act As Action, ParamArray answers() As Action(Of Form)) As List(Of String)
         Dim before = Application.OpenForms.Cast(Of Form)().ToList()
