@@ -58,8 +58,12 @@ Public Class MAP
     End Sub
 
     Private Sub btnAutoRemoveSet_Click(sender As Object, e As EventArgs) Handles btnAutoRemoveSet.Click
-        FindOffset()
-        num_RemoveInterval.Value = OffsetValue
+        Try
+            FindOffset()
+            num_RemoveInterval.Value = OffsetValue
+        Catch ex As Exception
+            MessageBox.Show("Generic Error: This is probably your fault, I just do as I'm programmed.", "What?", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 #End Region
 
@@ -241,15 +245,18 @@ Public Class MAP
         Dim TXTreader As IO.StreamReader
         TXTreader = FileIO.FileSystem.OpenTextFileReader(XYZfile)
 
-        Dim row As String = TXTreader.ReadLine
+        Try
+            Dim row As String = TXTreader.ReadLine
 
 
-        ' Remove(10) keeps the first 10 characters. It throws if the first line is shorter than
-        ' 10, and nothing here catches that.
-        row = row.Remove(10)
-        OffsetValue = row.Trim
+            ' Remove(10) keeps the first 10 characters. It throws if the first line is shorter than
+            ' 10; the Auto button's handler catches that.
+            row = row.Remove(10)
+            OffsetValue = row.Trim
 
-        TXTreader.Close()
+        Finally
+            TXTreader.Close()
+        End Try
 
     End Sub
 

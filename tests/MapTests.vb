@@ -92,9 +92,19 @@ Public Class MapTests
         Assert.False(File.Exists(OutputFileName))
     End Sub
 
+    ' The logo and the Auto button are raised through OnClick: a PictureBox has no PerformClick, and Auto starts disabled.
+    Private Function Click(control As Control) As List(Of String)
+        Dim onClick = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return Answering(Sub() onClick.Invoke(control, {EventArgs.Empty}), AddressOf Dismiss)
+    End Function
+
     <Fact>
     Sub Logo_ShowsAbout()
-        Dim onClick = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Assert.Single(Answering(Sub() onClick.Invoke(Map.PictureBox5, {EventArgs.Empty}), AddressOf Dismiss))
+        Assert.Single(Click(Map.PictureBox5))
+    End Sub
+
+    <Fact>
+    Sub AutoSet_WithNoFileChosen_ShowsAnErrorRatherThanCrashing()
+        Assert.Equal({"What?"}, Click(Map.btnAutoRemoveSet))
     End Sub
 End Class
