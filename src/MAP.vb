@@ -71,7 +71,8 @@ Public Class MAP
 #Region "Process"
     Private Sub btn_Process_Click(sender As Object, e As EventArgs) Handles btn_Process.Click
 
-
+        Dim TXTreader As IO.StreamReader = Nothing
+        Dim XYZwriter As IO.StreamWriter = Nothing
         Try
 
 
@@ -89,12 +90,11 @@ Public Class MAP
 
             Dim lineNumber As Integer = 0
 
-            Dim TXTreader As IO.StreamReader
             TXTreader = FileIO.FileSystem.OpenTextFileReader(XYZfile)
 
             ' Append mode: if OutputFileName already exists, new rows are added after its old
             ' contents.
-            Dim XYZwriter As New IO.StreamWriter(OutputFileName, True)
+            XYZwriter = New IO.StreamWriter(OutputFileName, True)
 
 
             '''""LINE COMBOS
@@ -196,7 +196,14 @@ Public Class MAP
             ProgressBar1.Visible = False
 
         Catch ex As Exception
+            If TXTreader IsNot Nothing Then TXTreader.Close()
+            ' Closing flushes what the writer still holds, which can fail as the write did.
+            Try
+                If XYZwriter IsNot Nothing Then XYZwriter.Close()
+            Catch
+            End Try
             MessageBox.Show("I sense an evil aura coming this file...", "Mysterious Error...", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ProgressBar1.Visible = False
 
         End Try
 

@@ -92,6 +92,13 @@ Public Class MapTests
         Assert.False(File.Exists(OutputFileName))
     End Sub
 
+    <Fact>
+    Sub DoIt_WithNoOutputFolder_ShowsMysteriousErrorAndReleasesTheInput()
+        Assert.Equal({"Mysterious Error..."}, DoIt("C 1 2 3" & vbLf))
+        File.Open(XYZfile, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Dispose()
+        Assert.False(Map.ProgressBar1.Visible)
+    End Sub
+
     ' The logo and the Auto button are raised through OnClick: a PictureBox has no PerformClick, and Auto starts disabled.
     Private Function Click(control As Control) As List(Of String)
         Dim onClick = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
