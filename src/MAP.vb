@@ -27,7 +27,7 @@ Public Class MAP
 
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MAP_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         lbl_XYZFileLocation.Visible = False
         lbl_OutputLocation.Visible = False
