@@ -15,7 +15,7 @@ Public Class MAP
             OpenFileDialog1.Filter = "XYZ Files|*.XYZ|TXT Files|*.TXT"
             OpenFileDialog1.ShowDialog()
 
-            XYZfile = OpenFileDialog1.FileName.ToString
+            XYZfile = OpenFileDialog1.FileName
             lbl_XYZFileLocation.Visible = True
             lbl_XYZFileLocation.Text = XYZfile
 
