@@ -83,12 +83,10 @@ Public Class MAP
             Dim TotalTime As Long = 0
 
 
-            Dim BigLoop As Boolean = True
 
             ProgressBar1.Visible = True
 
 
-            Dim lineNumber As Integer = 0
 
             TXTreader = FileIO.FileSystem.OpenTextFileReader(XYZfile)
 
@@ -108,7 +106,6 @@ Public Class MAP
 
             Dim row As String
             While Not TXTreader.EndOfStream       'Read in the file
-                lineNumber += 1
                 row = TXTreader.ReadLine()
 
 
@@ -133,7 +130,6 @@ Public Class MAP
 
                             ElseIf value2.Length > 0 Then
 
-                                Dim CSVarray(4) As xyz2drow
 
 
                                 ' Grouping runs across lines, not per line. Counter starts at -1,
@@ -248,7 +244,6 @@ Public Class MAP
 
     Sub FindOffset()
 
-        Dim line As Integer = 0
         Dim TXTreader As IO.StreamReader
         TXTreader = FileIO.FileSystem.OpenTextFileReader(XYZfile)
 
